@@ -97,6 +97,29 @@ Partial Public Class SelnoVex
         Return tm
     End Function
  
+    Public Function tmoonphase(ByVal n As Long, ByVal phase As Integer) As Double
+        ' The Julian date of the true new moon of lunation n, counted from the first new moon of
+        ' 1900: the mean lunation, then the periodic terms of the Sun's anomaly M, the Moon's
+        ' anomaly Mm and the Moon's argument of latitude F. Only the new moon, phase 0, is worked
+        ' out here.
+        Const RPD As Double = Math.PI / 180
+        Dim T, T2, T3, M, Mm, F, jd As Double
+        T = n / 1236.85
+        T2 = T * T
+        T3 = T2 * T
+        jd = 2415020.75933 + 29.53058868 * n + 0.0001178 * T2 - 0.000000155 * T3 _
+            + 0.00033 * Math.Sin(RPD * (166.56 + 132.87 * T - 0.009173 * T2))
+        M = RPD * (359.2242 + 29.10535608 * n - 0.0000333 * T2 - 0.00000347 * T3)
+        Mm = RPD * (306.0253 + 385.81691806 * n + 0.0107306 * T2 + 0.00001236 * T3)
+        F = RPD * (21.2964 + 390.67050646 * n - 0.0016528 * T2 - 0.00000239 * T3)
+        jd = jd + (0.1734 - 0.000393 * T) * Math.Sin(M) + 0.0021 * Math.Sin(2 * M) _
+            - 0.4068 * Math.Sin(Mm) + 0.0161 * Math.Sin(2 * Mm) - 0.0004 * Math.Sin(3 * Mm) _
+            + 0.0104 * Math.Sin(2 * F) - 0.0051 * Math.Sin(M + Mm) - 0.0074 * Math.Sin(M - Mm) _
+            + 0.0004 * Math.Sin(2 * F + M) - 0.0004 * Math.Sin(2 * F - M) _
+            - 0.0006 * Math.Sin(2 * F + Mm) + 0.001 * Math.Sin(2 * F - Mm) + 0.0005 * Math.Sin(M + 2 * Mm)
+        Return jd
+    End Function
+ 
     Public Sub jdn_julian(ByVal jdn As Long, ByRef iYear As Integer, ByRef iMonth As Integer, ByRef iDay As Integer)
         Dim temp_i1, temp_i2, temp_i3, temp_i4 As Long
         temp_i1 = jdn + 1402

@@ -58,6 +58,58 @@ Partial Public Class SelnoVex
         End Select
     End Function
     ''' <summary>
+    ''' Gives the Persian date of MDate as "yyyy/MM/dd".
+    ''' </summary>
+    Private Function M2S(ByVal MDate As Date) As String
+        Dim Peg As New System.Globalization.PersianCalendar
+        Return Peg.GetYear(MDate) & "/" & Format(Peg.GetMonth(MDate), "00") & "/" & Format(Peg.GetDayOfMonth(MDate), "00")
+    End Function
+    ''' <summary>
+    ''' Gives the Date of a Persian "yyyy/MM/dd" string.
+    ''' </summary>
+    Private Function S2M(ByVal SH_Date As String) As Date
+        Dim Peg As New System.Globalization.PersianCalendar
+        Dim Part() As String = SH_Date.Split("/"c)
+        Return Peg.ToDateTime(Part(0), Part(1), Part(2), 0, 0, 0, 0)
+    End Function
+    ''' <summary>
+    ''' Gives the lunar day of the month for the grid's small label, from the lunar date that
+    ''' S2G_Full gives, shift included. GHamari_Event keeps the value it had.
+    ''' </summary>
+    Private Function S2G(ByVal SH_Date As String) As String
+        Dim OldEvent As String = GHamari_Event
+        Dim tmp As String = S2G_Full(SH_Date)
+        GHamari_Event = OldEvent
+        Return Mid(tmp, InStrRev(tmp, "/") + 1).TrimStart("0"c)
+    End Function
+    ''' <summary>
+    ''' When the control loads it lays out its grid, fills the current month and selects today.
+    ''' </summary>
+    Private Sub SelnoVex_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        LocateControls()
+        Location_Control()
+        FillThisMonth()
+        Today()
+    End Sub
+    Private Sub btnNextMonth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextMonth.Click, ButtonX1.Click
+        Dim Peg As New System.Globalization.PersianCalendar
+        ShowMonth(Peg.AddMonths(ThisDate, 1))
+    End Sub
+    Private Sub btnPriorMonth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPriorMonth.Click, ButtonX2.Click
+        Dim Peg As New System.Globalization.PersianCalendar
+        ShowMonth(Peg.AddMonths(ThisDate, -1))
+    End Sub
+    ''' <summary>
+    ''' Clears the old month's colours, then fills the month of NewDate. _FarsiDate follows, so
+    ''' SelectDay reads the year and month shown.
+    ''' </summary>
+    Private Sub ShowMonth(ByVal NewDate As Date)
+        ThisDate = NewDate
+        _FarsiDate = M2S(NewDate)
+        ClearAllSelection()
+        FillThisMonth()
+    End Sub
+    ''' <summary>
     ''' SelectDay reads _FarsiDate, so _FarsiDate must already hold a "yyyy/MM/dd" string.
     ''' </summary>
     Public Sub Today()

@@ -95,6 +95,26 @@ Partial Public Class SelnoVex
     ''' </summary>
     Public Event BeforeClicked As BeforeClickedEventHandler
     Public Event AfterClicked As AfterClickedEventHandler
+    Public Delegate Sub BeforeClickedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
+    Public Delegate Sub AfterClickedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
+
+    Public Property SelectedDay() As Integer
+        Get
+            Return _SelectedDay
+        End Get
+        Set(ByVal value As Integer)
+            _SelectedDay = value
+        End Set
+    End Property
+
+    Public Property ThisDate() As DateTime
+        Get
+            Return _ThisDate
+        End Get
+        Set(ByVal value As DateTime)
+            _ThisDate = value
+        End Set
+    End Property
 
     ''' <summary>
     ''' InitializeComponent creates the controls and hooks up the WithEvents handlers. No control
