@@ -1,0 +1,15 @@
+' The host's part and no more: a form that holds the SelnoVex calendar, sized to its calendar.
+Module Program
+
+    Sub Main()
+        Dim Calendar As New SelnoVex.SelnoVex
+        ' The calendar takes 276 x 185 in the font it was drawn with. Where that font measures
+        ' otherwise (Mono's stand-in for Tahoma), the calendar's frame grows with it.
+        Dim Scale As SizeF = Calendar.CurrentAutoScaleDimensions
+        Calendar.Size = New Size(CInt(276 * Scale.Width / 6), CInt(185 * Scale.Height / 13))
+        Dim Host As New Form With {.Text = "SelnoVex", .ClientSize = Calendar.Size}
+        Host.Controls.Add(Calendar)
+        Application.Run(Host)
+    End Sub
+
+End Module
