@@ -9,6 +9,9 @@ Module Program
         Calendar.Size = New Size(CInt(276 * Scale.Width / 6), CInt(185 * Scale.Height / 13))
         Dim Host As New Form With {.Text = "SelnoVex", .ClientSize = Calendar.Size}
         Host.Controls.Add(Calendar)
+        ' After each click the title shows the day's Persian, Gregorian and lunar dates.
+        AddHandler Calendar.AfterClicked, Sub(sender As Object, e As EventArgs) _
+            Host.Text = Calendar.SHamsi_Event & "   " & Calendar.Miladi_Event & "   " & Calendar.GHamari_Event
         Application.Run(Host)
     End Sub
 

@@ -44,9 +44,8 @@ Partial Public Class SelnoVex
                 End If
                 If EnableReduce = True Then
                     date2 = S2M(SH_Date)
-                    ' ReduceDay1 goes straight to AddDays, so the date only moves backward when it
-                    ' is negative.
-                    date2 = date2.AddDays(ReduceDay1)
+                    ' ReduceDay1 is taken off, so a positive ReduceDay1 moves the date backward.
+                    date2 = date2.AddDays(-ReduceDay1)
                     Syear = Peg.GetYear(date2)
                     Smonth = Peg.GetMonth(date2)
                     Sday = Peg.GetDayOfMonth(date2)
@@ -110,6 +109,26 @@ Partial Public Class SelnoVex
         FillThisMonth()
     End Sub
     ''' <summary>
+    ''' A click on a day cell selects its day, a grey one in its own month, and hands the host the
+    ''' day's Persian, Gregorian and lunar dates as "month/day".
+    ''' </summary>
+    Private Sub BtnDay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            BtnDay1.Click, BtnDay2.Click, BtnDay3.Click, BtnDay4.Click, BtnDay5.Click, BtnDay6.Click, BtnDay7.Click, _
+            BtnDay8.Click, BtnDay9.Click, BtnDay10.Click, BtnDay11.Click, BtnDay12.Click, BtnDay13.Click, BtnDay14.Click, _
+            BtnDay15.Click, BtnDay16.Click, BtnDay17.Click, BtnDay18.Click, BtnDay19.Click, BtnDay20.Click, BtnDay21.Click, _
+            BtnDay22.Click, BtnDay23.Click, BtnDay24.Click, BtnDay25.Click, BtnDay26.Click, BtnDay27.Click, BtnDay28.Click, _
+            BtnDay29.Click, BtnDay30.Click, BtnDay31.Click, BtnDay32.Click, BtnDay33.Click, BtnDay34.Click, BtnDay35.Click, _
+            BtnDay36.Click, BtnDay37.Click, BtnDay38.Click, BtnDay39.Click, BtnDay40.Click, BtnDay41.Click, BtnDay42.Click
+        Dim Peg As New System.Globalization.PersianCalendar
+        Dim Cell As DevComponents.DotNetBar.ButtonX = sender
+        RaiseEvent BeforeClicked(Me, e)
+        SelectDay(Cell.Text, Cell.ForeColor = Color.DarkGray)
+        SHamsi_Event = Peg.GetMonth(ThisDate) & "/" & Peg.GetDayOfMonth(ThisDate)
+        Miladi_Event = ThisDate.Month & "/" & ThisDate.Day
+        S2G_Full(_FarsiDate)
+        RaiseEvent AfterClicked(Me, e)
+    End Sub
+    ''' <summary>
     ''' SelectDay reads _FarsiDate, so _FarsiDate must already hold a "yyyy/MM/dd" string.
     ''' </summary>
     Public Sub Today()
@@ -165,7 +184,7 @@ Partial Public Class SelnoVex
         ThisDay = _FarsiDate.ToString.Substring(8, 2)
         Dim index As String = FindControlIndex(TFarsiDay, GrayForeColor)
         Dim btn As DevComponents.DotNetBar.ButtonX = Me.Controls(index)
-        If btn.ForeColor = Color.LightGray Then
+        If btn.ForeColor = Color.DarkGray Then
             ' Takes the number after "BtnDay". A greyed button past the first row holds next
             ' month's days, and one in the first row holds the previous month's.
             Dim x As Integer = btn.Name.Substring(6)
@@ -186,7 +205,6 @@ Partial Public Class SelnoVex
                     ThisMonth = ThisMonth - 1
                 End If
             End If
-            ClearAllSelection()
             ' After the month changes, the day is in the shown month, so it is looked up again
             ' among non-grey buttons.
             index = FindControlIndex(TFarsiDay)

@@ -72,14 +72,14 @@ Partial Public Class SelnoVex
     ''' <summary>
     ''' These Boolean fields start as False until they are assigned.
     ''' </summary>
-    Dim Change_Ghamari As Boolean
-    Dim EnableAdd As Boolean
-    Dim EnableReduce As Boolean
+    Public Change_Ghamari As Boolean
+    Public EnableAdd As Boolean
+    Public EnableReduce As Boolean
     ''' <summary>
     ''' These Double fields start at 0 until they are assigned.
     ''' </summary>
-    Dim AddDay1 As Double
-    Dim ReduceDay1 As Double
+    Public AddDay1 As Double
+    Public ReduceDay1 As Double
     ''' <summary>
     ''' These are public fields rather than properties. The host can overwrite them at any time
     ''' without the control being told. They hold Nothing, not an empty string, until assigned, so
