@@ -129,13 +129,63 @@ Partial Public Class SelnoVex
         RaiseEvent AfterClicked(Me, e)
     End Sub
     ''' <summary>
+    ''' The today link goes back to today's month and selects today, from whatever month is shown.
+    ''' </summary>
+    Private Sub lblTodayTitle_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblTodayTitle.LinkClicked
+        ShowMonth(Date.Now)
+        Today()
+    End Sub
+    ''' <summary>
+    ''' The title opens the year picker over the calendar.
+    ''' </summary>
+    Private Sub lblTitle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblTitle.Click
+        RibbonYear.Location = New System.Drawing.Point(0, 0)
+        RibbonYear.BringToFront()
+        RibbonYear.Visible = True
+    End Sub
+    Private Sub BtnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNext.Click
+        LabelYears(BtnYear9.Text + 1)
+    End Sub
+    Private Sub BtnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBack.Click
+        LabelYears(BtnYear1.Text - 9)
+    End Sub
+    ''' <summary>
+    ''' Labels the nine year buttons, and their tooltips, with nine years from FirstYear on.
+    ''' </summary>
+    Private Sub LabelYears(ByVal FirstYear As Integer)
+        Dim i As Integer
+        For i = 1 To 9
+            Me.RibbonYear.Controls("Btnyear" & i).Text = FirstYear + i - 1
+            ToolTip1.SetToolTip(Me.RibbonYear.Controls("Btnyear" & i), Me.RibbonYear.Controls("Btnyear" & i).Text)
+        Next
+    End Sub
+    ''' <summary>
+    ''' A year button keeps its year in Year1 and opens the month picker in the year picker's place.
+    ''' </summary>
+    Private Sub BtnYear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            BtnYear1.Click, BtnYear2.Click, BtnYear3.Click, BtnYear4.Click, BtnYear5.Click, BtnYear6.Click, BtnYear7.Click, BtnYear8.Click, BtnYear9.Click
+        Year1 = sender.Text
+        RibbonYear.Visible = False
+        RibbonMonth.Location = RibbonYear.Location
+        RibbonMonth.BringToFront()
+        RibbonMonth.Visible = True
+    End Sub
+    ''' <summary>
+    ''' A month button, its Tag the month's number, shows that month of the year in Year1.
+    ''' </summary>
+    Private Sub BtnMonth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            BtnMonth1.Click, BtnMonth2.Click, BtnMonth3.Click, BtnMonth4.Click, BtnMonth5.Click, BtnMonth6.Click, _
+            BtnMonth7.Click, BtnMonth8.Click, BtnMonth9.Click, BtnMonth10.Click, BtnMonth11.Click, BtnMonth12.Click
+        RibbonMonth.Visible = False
+        ShowMonth(S2M(Year1 & "/" & sender.Tag & "/01"))
+    End Sub
+    ''' <summary>
     ''' SelectDay reads _FarsiDate, so _FarsiDate must already hold a "yyyy/MM/dd" string.
     ''' </summary>
     Public Sub Today()
         Dim tmp As String
         Dim day, month, year As String
         Dim MyYear As Integer
-        Dim i As Integer
         Dim Peg As New System.Globalization.PersianCalendar
         year = Peg.GetYear(System.DateTime.Now).ToString
         month = Peg.GetMonth(System.DateTime.Now).ToString
@@ -148,11 +198,7 @@ Partial Public Class SelnoVex
         P_Day_select = day
         ' The nine year buttons show the nine years after this one. Year 1403 labels Btnyear1 to
         ' Btnyear9 as 1404 to 1412.
-        For i = 1 To 9
-            Me.RibbonYear.Controls("Btnyear" & i).Text = MyYear + 1
-            ToolTip1.SetToolTip(Me.RibbonYear.Controls("Btnyear" & i), Me.RibbonYear.Controls("Btnyear" & i).Text)
-            MyYear = MyYear + 1
-        Next
+        LabelYears(MyYear + 1)
     End Sub
     ''' <summary>
     ''' Undoes the Orange and Magenta colour tables from FillThisMonth. Both label rows move below

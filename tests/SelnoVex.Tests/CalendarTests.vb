@@ -13,7 +13,7 @@ Public Class CalendarTests
             Dim Year As Integer = Peg.GetYear(Clock), Month As Integer = Peg.GetMonth(Clock), Day As Integer = Peg.GetDayOfMonth(Clock)
             Assert.EndsWith(" " & Year, Host.Part("lblTitle").Text)
             Assert.Equal("امروز : " & Year & "/" & Month.ToString("00") & "/" & Day.ToString("00"), Host.Part("lblTodayTitle").Text)
-            Dim Today As ButtonX = Assert.Single(Enumerable.Range(1, 42).Select(Function(i) Host.Cell(i)).Where(Function(b) b.Checked))
+            Dim Today As ButtonX = Host.Selected()
             Assert.Equal(Day.ToString, Today.Text)
             Assert.Equal(Color.DarkViolet, Today.ForeColor)
             Assert.Equal(Day, Host.Calendar.SelectedDay)

@@ -23,6 +23,21 @@ Public Class HostForm
     End Function
 
     ''' <summary>
+    ''' The one day cell that shows as selected.
+    ''' </summary>
+    Public Function Selected() As ButtonX
+        Return Assert.Single(Enumerable.Range(1, 42).Select(Function(i) Cell(i)).Where(Function(b) b.Checked))
+    End Function
+
+    ''' <summary>
+    ''' Raises a part's event as a click on it does, through its own On... method.
+    ''' </summary>
+    Public Sub Raise(ByVal Name As String, ByVal Method As String, ByVal Args As EventArgs)
+        Dim Target As Control = Part(Name)
+        Target.GetType().GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {Args})
+    End Sub
+
+    ''' <summary>
     ''' Walks with the calendar's own arrows to the Persian month Year/Month.
     ''' </summary>
     Public Sub ShowMonth(ByVal Year As Integer, ByVal Month As Integer)
