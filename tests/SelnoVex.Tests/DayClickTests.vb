@@ -45,32 +45,23 @@ Public Class DayClickTests
         End Using
     End Sub
 
-    ' Job 6: a shift of one day forward shows in the click's lunar date and in the grid. 9
-    ' Farvardin 1404 is 28 Ramadan unshifted.
-    <Fact>
-    Public Sub LunarShiftMovesTheClickAndTheGrid()
+    ' Job 6: a shift of one day shows in the click's lunar date and in the grid. AddDay1 moves it
+    ' forward and a positive ReduceDay1 back: 9 and 10 Farvardin 1404 are 28 and 29 Ramadan
+    ' unshifted.
+    <Theory>
+    <InlineData(True, 15, "9/29")>
+    <InlineData(False, 16, "9/28")>
+    Public Sub LunarShiftMovesTheClickAndTheGrid(ByVal Add As Boolean, ByVal Index As Integer, ByVal Lunar As String)
         Using Host As New HostForm
             Host.Calendar.Change_Ghamari = True
-            Host.Calendar.EnableAdd = True
+            Host.Calendar.EnableAdd = Add
             Host.Calendar.AddDay1 = 1
-            Host.ShowMonth(1404, 1)
-            Host.Cell(15).PerformClick()
-            Assert.Equal("9/29", Host.Calendar.GHamari_Event)
-            Assert.Equal("29", Host.Part("lblGHDay15").Text)
-        End Using
-    End Sub
-
-    ' A positive ReduceDay1 takes days off: 10 Farvardin 1404, 29 Ramadan, shows as 28.
-    <Fact>
-    Public Sub LunarShiftReducesByAPositiveReduceDay()
-        Using Host As New HostForm
-            Host.Calendar.Change_Ghamari = True
-            Host.Calendar.EnableReduce = True
+            Host.Calendar.EnableReduce = Not Add
             Host.Calendar.ReduceDay1 = 1
             Host.ShowMonth(1404, 1)
-            Host.Cell(16).PerformClick()
-            Assert.Equal("9/28", Host.Calendar.GHamari_Event)
-            Assert.Equal("28", Host.Part("lblGHDay16").Text)
+            Host.Cell(Index).PerformClick()
+            Assert.Equal(Lunar, Host.Calendar.GHamari_Event)
+            Assert.Equal(Lunar.Substring(2), Host.Part("lblGHDay" & Index).Text)
         End Using
     End Sub
 
