@@ -163,7 +163,8 @@ Partial Public Class SelnoVex
     ''' A year button keeps its year in Year1 and opens the month picker in the year picker's place.
     ''' </summary>
     Private Sub BtnYear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
-            BtnYear1.Click, BtnYear2.Click, BtnYear3.Click, BtnYear4.Click, BtnYear5.Click, BtnYear6.Click, BtnYear7.Click, BtnYear8.Click, BtnYear9.Click
+            BtnYear1.Click, BtnYear2.Click, BtnYear3.Click, BtnYear4.Click, BtnYear5.Click, _
+            BtnYear6.Click, BtnYear7.Click, BtnYear8.Click, BtnYear9.Click
         Year1 = sender.Text
         RibbonYear.Visible = False
         RibbonMonth.Location = RibbonYear.Location
