@@ -4,7 +4,8 @@ Module Program
     Sub Main()
         Dim Calendar As New SelnoVex.SelnoVex
         ' The calendar takes 276 x 185 in the font it was drawn with. Where that font measures
-        ' otherwise (Mono's stand-in for Tahoma), the calendar's frame grows with it.
+        ' otherwise (Mono's stand-in for Tahoma), the calendar's frame grows with it. 6 x 13 is the
+        ' designer's AutoScaleDimensions, which the control overwrites once it has scaled itself.
         Dim Scale As SizeF = Calendar.CurrentAutoScaleDimensions
         Calendar.Size = New Size(CInt(276 * Scale.Width / 6), CInt(185 * Scale.Height / 13))
         Dim Host As New Form With {.Text = "SelnoVex", .ClientSize = Calendar.Size}
