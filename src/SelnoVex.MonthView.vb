@@ -155,8 +155,8 @@ Partial Public Class SelnoVex
     Private Sub LabelYears(ByVal FirstYear As Integer)
         Dim i As Integer
         For i = 1 To 9
-            Me.RibbonYear.Controls("Btnyear" & i).Text = FirstYear + i - 1
-            ToolTip1.SetToolTip(Me.RibbonYear.Controls("Btnyear" & i), Me.RibbonYear.Controls("Btnyear" & i).Text)
+            Me.RibbonYear.Controls("BtnYear" & i).Text = FirstYear + i - 1
+            ToolTip1.SetToolTip(Me.RibbonYear.Controls("BtnYear" & i), Me.RibbonYear.Controls("BtnYear" & i).Text)
         Next
     End Sub
     ''' <summary>
@@ -194,11 +194,11 @@ Partial Public Class SelnoVex
         MyYear = year
         tmp = year & "/" & Format(Val(month), "00") & "/" & Format(Val(day), "00")
         lblTodayTitle.Text = "امروز : " & tmp
-        lblToday = SelectDay(day)
+        BtnToday = SelectDay(day)
         P_Day_Today = tmp
         P_Day_select = day
-        ' The nine year buttons show the nine years after this one. Year 1403 labels Btnyear1 to
-        ' Btnyear9 as 1404 to 1412.
+        ' The nine year buttons show the nine years after this one. Year 1403 labels BtnYear1 to
+        ' BtnYear9 as 1404 to 1412.
         LabelYears(MyYear + 1)
     End Sub
     ''' <summary>
@@ -208,8 +208,8 @@ Partial Public Class SelnoVex
     Private Sub ClearAllSelection()
         Dim Ctr As Integer
         For Ctr = 1 To 42
-            CType(Me.Controls("Btnday" & Ctr), DevComponents.DotNetBar.ButtonX).ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-            If CType(Me.Controls("Btnday" & Ctr), DevComponents.DotNetBar.ButtonX).Checked Then CType(Me.Controls("Btnday" & Ctr), DevComponents.DotNetBar.ButtonX).Checked = False
+            CType(Me.Controls("BtnDay" & Ctr), DevComponents.DotNetBar.ButtonX).ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+            If CType(Me.Controls("BtnDay" & Ctr), DevComponents.DotNetBar.ButtonX).Checked Then CType(Me.Controls("BtnDay" & Ctr), DevComponents.DotNetBar.ButtonX).Checked = False
             Me.Controls("lblMiLDay" & Ctr).Top = 432
             Me.Controls("lblGHDay" & Ctr).Top = 480
         Next
@@ -265,16 +265,16 @@ Partial Public Class SelnoVex
         If SelectedDay <> 0 Then ClearSelection()
         SelectedDay = TFarsiDay
 
-        If ThisDate.ToString.Substring(0, 10) = Date.Now.ToString.Substring(0, 10) Then lblToday = Me.Controls(index)
+        If ThisDate.ToString.Substring(0, 10) = Date.Now.ToString.Substring(0, 10) Then BtnToday = Me.Controls(index)
 
         ' Today's button is recoloured only while today's year and month are shown. It is white
         ' when selected and black otherwise.
         If _FarsiDate.ToString.Substring(0, 7) = M2S(Date.Now).ToString.Substring(0, 7) Then
-            If Not (lblToday Is Nothing) Then
-                If index = lblToday.Name Then
-                    CType(Me.Controls(lblToday.Name), DevComponents.DotNetBar.ButtonX).ForeColor = Color.White
+            If Not (BtnToday Is Nothing) Then
+                If index = BtnToday.Name Then
+                    CType(Me.Controls(BtnToday.Name), DevComponents.DotNetBar.ButtonX).ForeColor = Color.White
                 Else
-                    CType(Me.Controls(lblToday.Name), DevComponents.DotNetBar.ButtonX).ForeColor = Color.Black
+                    CType(Me.Controls(BtnToday.Name), DevComponents.DotNetBar.ButtonX).ForeColor = Color.Black
                 End If
             End If
         End If
@@ -324,7 +324,7 @@ Partial Public Class SelnoVex
         LblDate.Text = ThisYear & "/" & ThisMonth & "/" & ThisDay
         ' Only the weekday of the month's first day is used. The time parts do not matter.
         Dim NewPegDate As DateTime = Peg.ToDateTime(tmp.Substring(0, 4), tmp.Substring(5, 2), 1, 1, 1, 1, 1)
-        Dim WeekDayIndex, ThisDaysInMonth, CurentIndex, Fcounter As Integer
+        Dim WeekDayIndex, ThisDaysInMonth, CurrentIndex, Fcounter As Integer
         ' The week starts on Saturday in column 1 and ends on Friday in column 7. A month starting
         ' on Monday puts day 1 in BtnDay3.
         If Peg.GetDayOfWeek(NewPegDate) = DayOfWeek.Saturday Then WeekDayIndex = 1
@@ -337,23 +337,23 @@ Partial Public Class SelnoVex
 
         ThisDaysInMonth = Peg.GetDaysInMonth(ThisYear, ThisMonth)
         Me.ResumeLayout(True)
-        For CurentIndex = WeekDayIndex To WeekDayIndex + ThisDaysInMonth - 1
-            Me.Controls("BtnDay" & CurentIndex).Text = (CurentIndex - WeekDayIndex + 1).ToString
-            Me.Controls("BtnDay" & CurentIndex).ForeColor = Color.Black
+        For CurrentIndex = WeekDayIndex To WeekDayIndex + ThisDaysInMonth - 1
+            Me.Controls("BtnDay" & CurrentIndex).Text = (CurrentIndex - WeekDayIndex + 1).ToString
+            Me.Controls("BtnDay" & CurrentIndex).ForeColor = Color.Black
 
         Next
 
         For Fcounter = WeekDayIndex To WeekDayIndex + ThisDaysInMonth - 1
             ' The Gregorian day sits beside its button and the lunar day 9 pixels lower. Only
             ' in-month days are placed.
-            Me.Controls("lblmilday" & Fcounter).Text = S2M(ThisYear & "/" & Format(Val(ThisMonth), "00") & "/" & Format(Val(Me.Controls("BtnDay" & Fcounter).Text), "00")).Day
-            Me.Controls("lblmilday" & Fcounter).Location = New System.Drawing.Point(Me.Controls("BtnDay" & Fcounter).Location.X + 20, Me.Controls("BtnDay" & Fcounter).Location.Y)
+            Me.Controls("lblMiLDay" & Fcounter).Text = S2M(ThisYear & "/" & Format(Val(ThisMonth), "00") & "/" & Format(Val(Me.Controls("BtnDay" & Fcounter).Text), "00")).Day
+            Me.Controls("lblMiLDay" & Fcounter).Location = New System.Drawing.Point(Me.Controls("BtnDay" & Fcounter).Location.X + 20, Me.Controls("BtnDay" & Fcounter).Location.Y)
         Next
 
         Dim Gcounter As Integer
         For Gcounter = WeekDayIndex To WeekDayIndex + ThisDaysInMonth - 1
-            Me.Controls("lblghday" & Gcounter).Text = S2G(ThisYear & "/" & Format(Val(ThisMonth), "00") & "/" & Format(Val(Me.Controls("BtnDay" & Gcounter).Text), "00"))
-            Me.Controls("lblghday" & Gcounter).Location = New System.Drawing.Point(Me.Controls("BtnDay" & Gcounter).Location.X + 20, Me.Controls("BtnDay" & Gcounter).Location.Y + 9)
+            Me.Controls("lblGHDay" & Gcounter).Text = S2G(ThisYear & "/" & Format(Val(ThisMonth), "00") & "/" & Format(Val(Me.Controls("BtnDay" & Gcounter).Text), "00"))
+            Me.Controls("lblGHDay" & Gcounter).Location = New System.Drawing.Point(Me.Controls("BtnDay" & Gcounter).Location.X + 20, Me.Controls("BtnDay" & Gcounter).Location.Y + 9)
 
         Next
 
@@ -364,25 +364,25 @@ Partial Public Class SelnoVex
             Me.Controls("BtnDay" & RedCounter).ForeColor = Color.Red
         Next
         ThisDaysInMonth = 1
-        ' The loop above leaves CurentIndex one past the month's last button. Nothing between may
+        ' The loop above leaves CurrentIndex one past the month's last button. Nothing between may
         ' change it. For WeekDayIndex 3 and 31 days this starts at 34, and buttons 34 to 42 show 1
         ' to 9.
-        For CurentIndex = CurentIndex To 42
-            Me.Controls("BtnDay" & CurentIndex).Text = ThisDaysInMonth
-            Me.Controls("BtnDay" & CurentIndex).ForeColor = Color.DarkGray
-            DirectCast(Me.Controls("BtnDay" & CurentIndex), ButtonX).ColorTable = eButtonColor.Orange
+        For CurrentIndex = CurrentIndex To 42
+            Me.Controls("BtnDay" & CurrentIndex).Text = ThisDaysInMonth
+            Me.Controls("BtnDay" & CurrentIndex).ForeColor = Color.DarkGray
+            DirectCast(Me.Controls("BtnDay" & CurrentIndex), ButtonX).ColorTable = eButtonColor.Orange
             ThisDaysInMonth = ThisDaysInMonth + 1
         Next
         ' The days before the first cell count down from the previous month's length. For month 1
         ' that is month 12 of the year before.
         ThisDaysInMonth = Peg.GetDaysInMonth(IIf(ThisMonth = 1, ThisYear - 1, ThisYear), IIf(ThisMonth = 1, 12, ThisMonth - 1))
-        For CurentIndex = WeekDayIndex - 1 To 1 Step -1
-            Me.Controls("BtnDay" & CurentIndex).Text = ThisDaysInMonth
-            Me.Controls("BtnDay" & CurentIndex).ForeColor = Color.DarkGray
-            DirectCast(Me.Controls("BtnDay" & CurentIndex), ButtonX).ColorTable = eButtonColor.Magenta
+        For CurrentIndex = WeekDayIndex - 1 To 1 Step -1
+            Me.Controls("BtnDay" & CurrentIndex).Text = ThisDaysInMonth
+            Me.Controls("BtnDay" & CurrentIndex).ForeColor = Color.DarkGray
+            DirectCast(Me.Controls("BtnDay" & CurrentIndex), ButtonX).ColorTable = eButtonColor.Magenta
             ThisDaysInMonth = ThisDaysInMonth - 1
         Next
-        If Not (lblToday Is Nothing) Then ClearSelection()
+        If Not (BtnToday Is Nothing) Then ClearSelection()
         Me.ResumeLayout(False)
     End Sub
     Private Function MonthName(ByVal MonthIndex As Integer) As String

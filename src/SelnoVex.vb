@@ -58,10 +58,10 @@ Partial Public Class SelnoVex
     ''' </summary>
     Private _FarsiDate As String = M2S(Date.Now)
     ''' <summary>
-    ''' This field is a ButtonX, like the day cells, despite its prefix. It stays Nothing until
-    ''' something assigns it, so any use must allow for Nothing.
+    ''' The day cell that shows today. It stays Nothing until something assigns it, so any use
+    ''' must allow for Nothing.
     ''' </summary>
-    Dim lblToday As DevComponents.DotNetBar.ButtonX = Nothing
+    Dim BtnToday As DevComponents.DotNetBar.ButtonX = Nothing
     Dim Farsi_Month As String
     Dim Farsi_Day As String
     Dim Farsi_Year As String
