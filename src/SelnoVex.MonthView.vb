@@ -1,8 +1,4 @@
-Imports System
-Imports System.Drawing
-Imports System.Windows.Forms
 Imports DevComponents.DotNetBar
-Imports System.Runtime.InteropServices
 Partial Public Class SelnoVex
     Inherits System.Windows.Forms.UserControl
 
@@ -24,7 +20,7 @@ Partial Public Class SelnoVex
                 Smonth = Peg.GetMonth(date2)
                 Sday = Peg.GetDayOfMonth(date2)
                 persian_islamic(Syear, Smonth, Sday)
-                tmp = Syear & "/" & Format(Val(Smonth), "00") & "/" & Format(Val(Sday), "00")
+                tmp = Syear & "/" & Format(Smonth, "00") & "/" & Format(Sday, "00")
                 ' Month and day are not zero-padded here, so the fifth of the ninth month gives
                 ' "9/5".
                 GHamari_Event = Smonth & "/" & Sday
@@ -38,7 +34,7 @@ Partial Public Class SelnoVex
                     Smonth = Peg.GetMonth(date2)
                     Sday = Peg.GetDayOfMonth(date2)
                     persian_islamic(Syear, Smonth, Sday)
-                    tmp = Syear & "/" & Format(Val(Smonth), "00") & "/" & Format(Val(Sday), "00")
+                    tmp = Syear & "/" & Format(Smonth, "00") & "/" & Format(Sday, "00")
                     GHamari_Event = Smonth & "/" & Sday
 
                 End If
@@ -50,7 +46,7 @@ Partial Public Class SelnoVex
                     Smonth = Peg.GetMonth(date2)
                     Sday = Peg.GetDayOfMonth(date2)
                     persian_islamic(Syear, Smonth, Sday)
-                    tmp = Syear & "/" & Format(Val(Smonth), "00") & "/" & Format(Val(Sday), "00")
+                    tmp = Syear & "/" & Format(Smonth, "00") & "/" & Format(Sday, "00")
                     GHamari_Event = Smonth & "/" & Sday
                 End If
                 Return tmp
@@ -220,15 +216,14 @@ Partial Public Class SelnoVex
         ' FindControlIndex returns an empty string when no button shows SelectedDay, and then
         ' nothing is changed.
         index = FindControlIndex(SelectedDay)
-        If index <> "" Then CType(Me.Controls(index), DevComponents.DotNetBar.ButtonX).ForeColor = Color.Black
+        If index <> "" Then Me.Controls(index).ForeColor = Color.Black
 
     End Sub
     Public Function SelectDay(ByVal TFarsiDay As Integer, Optional ByVal GrayForeColor As Boolean = False) As DevComponents.DotNetBar.ButtonX
-        Dim ThisYear, ThisMonth, ThisDay As String
-        ' Assumes _FarsiDate is "yyyy/MM/dd": year at 0, month at 5, day at 8.
-        ThisYear = _FarsiDate.ToString.Substring(0, 4)
-        ThisMonth = _FarsiDate.ToString.Substring(5, 2)
-        ThisDay = _FarsiDate.ToString.Substring(8, 2)
+        Dim ThisYear, ThisMonth As String
+        ' Assumes _FarsiDate is "yyyy/MM/dd": year at 0, month at 5.
+        ThisYear = _FarsiDate.Substring(0, 4)
+        ThisMonth = _FarsiDate.Substring(5, 2)
         Dim index As String = FindControlIndex(TFarsiDay, GrayForeColor)
         Dim btn As DevComponents.DotNetBar.ButtonX = Me.Controls(index)
         If btn.ForeColor = Color.DarkGray Then
@@ -269,12 +264,12 @@ Partial Public Class SelnoVex
 
         ' Today's button is recoloured only while today's year and month are shown. It is white
         ' when selected and black otherwise.
-        If _FarsiDate.ToString.Substring(0, 7) = M2S(Date.Now).ToString.Substring(0, 7) Then
+        If _FarsiDate.Substring(0, 7) = M2S(Date.Now).Substring(0, 7) Then
             If Not (BtnToday Is Nothing) Then
                 If index = BtnToday.Name Then
-                    CType(Me.Controls(BtnToday.Name), DevComponents.DotNetBar.ButtonX).ForeColor = Color.White
+                    BtnToday.ForeColor = Color.White
                 Else
-                    CType(Me.Controls(BtnToday.Name), DevComponents.DotNetBar.ButtonX).ForeColor = Color.Black
+                    BtnToday.ForeColor = Color.Black
                 End If
             End If
         End If
@@ -404,11 +399,10 @@ Partial Public Class SelnoVex
     End Function
     Private Sub LocateControls()
         Dim btnx As DevComponents.DotNetBar.ButtonX = Nothing
-        Dim CtrIndex, Rctr, Cctr, HCtr, VCtr As Integer
+        Dim Rctr, Cctr, HCtr, VCtr As Integer
         Dim CtrName As String
         For Rctr = 1 To 6
             For Cctr = 1 To 7
-                CtrIndex = CtrIndex + 1
                 CtrName = "BtnDay" & (Rctr - 1) * 7 + Cctr
                 If CtrName = "BtnDay1" Then btnx = Me.BtnDay1
                 If CtrName = "BtnDay2" Then btnx = Me.BtnDay2
@@ -470,7 +464,7 @@ Partial Public Class SelnoVex
     Private Sub Location_Control()
         Dim index As Integer
         For index = 1 To 42
-            CType(Me.Controls("BtnDay" & index), DevComponents.DotNetBar.ButtonX).Width = 20
+            Me.Controls("BtnDay" & index).Width = 20
         Next index
     End Sub
 

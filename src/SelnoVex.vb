@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 <ToolboxBitmap("D:\Files\My Files\VB 2008\PrineRa Soft\PrineRa Cal\PrineRa Cal\ToolboxBitmap1.bmp")> _
 Partial Public Class SelnoVex
