@@ -1,8 +1,6 @@
 Option Explicit On
 Option Infer Off
 Partial Public Class SelnoVex
-    Inherits System.Windows.Forms.UserControl
-
 #Region " Calendar core extensions "
  
     'PERSIAN ENGINE

@@ -1,6 +1,4 @@
 Partial Public Class SelnoVex
-    Inherits System.Windows.Forms.UserControl
-
     Friend WithEvents BtnDay1 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
     Friend WithEvents BtnDay2 As DevComponents.DotNetBar.ButtonX

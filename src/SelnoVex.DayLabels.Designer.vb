@@ -1,6 +1,4 @@
 Partial Class SelnoVex
-    Inherits System.Windows.Forms.UserControl
-
     Friend WithEvents lblMiLDay40 As System.Windows.Forms.Label
     Friend WithEvents lblMiLDay39 As System.Windows.Forms.Label
     Friend WithEvents lblMiLDay38 As System.Windows.Forms.Label

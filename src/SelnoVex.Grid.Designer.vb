@@ -1,6 +1,4 @@
 Partial Class SelnoVex
-    Inherits System.Windows.Forms.UserControl
-
     Friend WithEvents BtnDay36 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents BtnDay35 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents BtnDay34 As DevComponents.DotNetBar.ButtonX

@@ -1,7 +1,5 @@
 Imports DevComponents.DotNetBar
 Partial Public Class SelnoVex
-    Inherits System.Windows.Forms.UserControl
-
     ''' <summary>
     ''' Change_Ghamari False uses the date as is. True shifts it by AddDay1 or ReduceDay1 first. If
     ''' both flags are set, the ReduceDay1 result wins because it runs last. If neither is set, the
