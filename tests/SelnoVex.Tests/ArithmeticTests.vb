@@ -5,7 +5,7 @@ Public Class ArithmeticTests
 
     Private ReadOnly Calendar As New SelnoVex.SelnoVex
 
-    ' Job 7: a Persian date through its Julian day number to the lunar hijri date.
+    ' A Persian date through its Julian day number to the lunar hijri date.
     <Fact>
     Public Sub PersianDateGivesItsJulianDayAndLunarDate()
         Assert.Equal(2460390L, Calendar.persian_jdn(1403, 1, 1))

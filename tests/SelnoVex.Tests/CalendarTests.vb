@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class CalendarTests
 
-    ' Job 1: the control opens on today's month, with today selected and its Gregorian and lunar
+    ' The control opens on today's month, with today selected and its Gregorian and lunar
     ' days beside it.
     <Fact>
     Public Sub OpensOnTodaysMonthWithTodaySelected()
@@ -27,7 +27,7 @@ Public Class CalendarTests
         End Using
     End Sub
 
-    ' Job 2: the arrows, and the plain buttons that share their handlers, step across the year's
+    ' The arrows, and the plain buttons that share their handlers, step across the year's
     ' end both ways.
     <Fact>
     Public Sub ArrowsStepAcrossTheYearsEnd()

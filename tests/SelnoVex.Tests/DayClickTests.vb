@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class DayClickTests
 
-    ' Job 3: BeforeClicked comes before the day is selected, AfterClicked after, with the day's
+    ' BeforeClicked comes before the day is selected, AfterClicked after, with the day's
     ' three dates. 10 Farvardin 1404 is 30 March 2025 and, by the control's reckoning, 29 Ramadan.
     <Fact>
     Public Sub ClickOnADayTellsTheHostItsThreeDates()
@@ -45,7 +45,7 @@ Public Class DayClickTests
         End Using
     End Sub
 
-    ' Job 6: a shift of one day shows in the click's lunar date and in the grid. AddDay1 moves it
+    ' A shift of one day shows in the click's lunar date and in the grid. AddDay1 moves it
     ' forward and a positive ReduceDay1 back: 9 and 10 Farvardin 1404 are 28 and 29 Ramadan
     ' unshifted.
     <Theory>

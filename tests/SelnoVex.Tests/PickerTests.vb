@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class PickerTests
 
-    ' Job 4: from another month, the today link brings back today's month with today selected.
+    ' From another month, the today link brings back today's month with today selected.
     <Fact>
     Public Sub TodayLinkBringsBackTodaysMonth()
         Using Host As New HostForm
@@ -17,7 +17,7 @@ Public Class PickerTests
         End Using
     End Sub
 
-    ' Job 5: the title opens the years over the calendar, a year opens the months in their place,
+    ' The title opens the years over the calendar, a year opens the months in their place,
     ' and a month shows that month of that year.
     <Fact>
     Public Sub TitleLeadsThroughAYearAndAMonthToThatMonth()
